@@ -37,7 +37,7 @@ Public Class ProgressBar1
             ' Stop the timer before the modal message box, or ticks keep firing while it is open
             ' and push Progress past 100.
             Timer1.Enabled = False
-            MsgBox(("Image Sucessfully Converted"))
+            MsgBox("Image Sucessfully Converted")
             Me.Hide()
 
         End If
